@@ -1,0 +1,54 @@
+Public Class DettagliPressoFlessione
+
+    Private Sub DettagliPressoFlessione_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Dim VerificaSoddisfata As String
+        Dim VerificaNonSoddisfata As String
+
+        ' Any other lang value leaves both verdict strings Nothing, so the labels show no text.
+        If lang = "it-IT" Then
+            VerificaSoddisfata = "VERIFICA SODDISFATTA"
+            VerificaNonSoddisfata = "VERIFICA NON SODDISFATTA"
+        ElseIf lang = "en-EN" Then
+            VerificaSoddisfata = "VERIFICATION SATISFIED"
+            VerificaNonSoddisfata = "VERIFICATION NOT SATISFIED"
+        ElseIf lang = "es-ES" Then
+            VerificaSoddisfata = "VERIFICACIÓN CONFORME"
+            VerificaNonSoddisfata = "VERIFICACIÓN NO CONFORME"
+        End If
+
+        yn0TB.Text = yn0_Global.ToString("N1")
+        Mrd0TB.Text = Mrd0_Global.ToString("N1")
+        MedTB.Text = Med_Global.ToString("N1")
+
+        ynTB.Text = yn_Global.ToString("N1")
+        MrdTB.Text = Mrd_Global.ToString("N1")
+        ' Both panels check against the same design moment.
+        Med2TB.Text = Med_Global.ToString("N1")
+
+        ' Equality passes: the check holds when the resisting moment at least equals the design
+        ' moment.
+        If Mrd0_Global >= Med_Global Then
+            MurNRLBL.Text = VerificaSoddisfata
+            MurNRLBL.ForeColor = Color.Green
+            MurNRLBL.Location = New Point(47, 145)
+        Else
+            MurNRLBL.Text = VerificaNonSoddisfata
+            MurNRLBL.ForeColor = Color.Red
+            ' The longer failure text starts further left (29 instead of 47).
+            MurNRLBL.Location = New Point(29, 145)
+        End If
+
+        If Mrd_Global >= Med_Global Then
+            MurRLBL.Text = VerificaSoddisfata
+            MurRLBL.ForeColor = Color.Green
+            MurRLBL.Location = New Point(47, 145)
+        Else
+            MurRLBL.Text = VerificaNonSoddisfata
+            MurRLBL.ForeColor = Color.Red
+            MurRLBL.Location = New Point(29, 145)
+        End If
+
+    End Sub
+
+End Class
