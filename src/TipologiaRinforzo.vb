@@ -1,0 +1,3 @@
+Public Class TipologiaRinforzo
+
+End Class
