@@ -102,6 +102,9 @@ Partial Class MainForm
         Me.TerminiDiServizioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.InformazioniSuVelvodorMasnoryAppToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ControllaAggiornamentiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.VerificheToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RibaltamentoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ConfinamentoColonnaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GroupPanel9 = New DevComponents.DotNetBar.Controls.GroupPanel
         Me.DetailsTaglioBT = New DevComponents.DotNetBar.ButtonX
         Me.Ver_BTN = New DevComponents.DotNetBar.ButtonX
@@ -1081,7 +1084,7 @@ Partial Class MainForm
         Me.BalloonFlessioneVerticale.SetBalloonText(Me.MenuStrip1, resources.GetString("MenuStrip1.BalloonText1"))
         Me.BalloonAngInc.SetBalloonText(Me.MenuStrip1, resources.GetString("MenuStrip1.BalloonText2"))
         Me.BalloonPasso.SetBalloonText(Me.MenuStrip1, resources.GetString("MenuStrip1.BalloonText3"))
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ModificaToolStripMenuItem, Me.ToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ModificaToolStripMenuItem, Me.VerificheToolStripMenuItem, Me.ToolStripMenuItem1})
         Me.MenuStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.MenuStrip1.Name = "MenuStrip1"
         'FileToolStripMenuItem
@@ -1117,6 +1120,16 @@ Partial Class MainForm
         'CaratteristicheRinforzoToolStripMenuItem
         resources.ApplyResources(Me.CaratteristicheRinforzoToolStripMenuItem, "CaratteristicheRinforzoToolStripMenuItem")
         Me.CaratteristicheRinforzoToolStripMenuItem.Name = "CaratteristicheRinforzoToolStripMenuItem"
+        'VerificheToolStripMenuItem
+        Me.VerificheToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RibaltamentoToolStripMenuItem, Me.ConfinamentoColonnaToolStripMenuItem})
+        Me.VerificheToolStripMenuItem.Name = "VerificheToolStripMenuItem"
+        Me.VerificheToolStripMenuItem.Text = "Verifiche"
+        'RibaltamentoToolStripMenuItem
+        Me.RibaltamentoToolStripMenuItem.Name = "RibaltamentoToolStripMenuItem"
+        Me.RibaltamentoToolStripMenuItem.Text = "Ribaltamento"
+        'ConfinamentoColonnaToolStripMenuItem
+        Me.ConfinamentoColonnaToolStripMenuItem.Name = "ConfinamentoColonnaToolStripMenuItem"
+        Me.ConfinamentoColonnaToolStripMenuItem.Text = "Confinamento colonna"
         'ToolStripMenuItem1
         resources.ApplyResources(Me.ToolStripMenuItem1, "ToolStripMenuItem1")
         Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TerminiDiServizioToolStripMenuItem, Me.InformazioniSuVelvodorMasnoryAppToolStripMenuItem, Me.ControllaAggiornamentiToolStripMenuItem})
@@ -1471,5 +1484,8 @@ Partial Class MainForm
     Friend WithEvents BNT_VerSper As DevComponents.DotNetBar.ButtonX
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents ControllaAggiornamentiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerificheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RibaltamentoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConfinamentoColonnaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

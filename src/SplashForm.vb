@@ -19,10 +19,15 @@ Public Class SplashForm
     End Sub
 
     Private Sub SplashForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim remoteVersion, localVersion As String
         openWord = False
         My.Application.ChangeUICulture(lang)
         ChangeLanguage(lang)
+        ControllaAggiornamenti()
+    End Sub
+
+    ''' <summary>Shows the local version and offers the update when the server has a newer one.</summary>
+    Public Sub ControllaAggiornamenti()
+        Dim remoteVersion, localVersion As String
         Dim satisfy As String
         Select Case lang
             Case "en-EN"
@@ -37,30 +42,30 @@ Public Class SplashForm
             Dim urlVersion, asktoUpdate, upTitle, locationURL As String
             Select Case lang
                 Case "en-EN"
-                    urlVersion = "https://updates.example/stonecrm_en/version.txt"
+                    urlVersion = My.Settings.IndirizzoAggiornamenti & "stonecrm_en/version.txt"
                     asktoUpdate = "A new version of the software is available. Do you want to upgrade now?"
                     upTitle = "Software update"
-                    locationURL = "https://updates.example/stonecrm_en/VelvodorStoneCRMApp_Setup_en_v"
+                    locationURL = My.Settings.IndirizzoAggiornamenti & "stonecrm_en/VelvodorStoneCRMApp_Setup_en_v"
                     satisfy = "Connect to the Internet to check for new updates."
 
                 Case "es-ES"
-                    urlVersion = "https://updates.example/stonecrm_es/version.txt"
+                    urlVersion = My.Settings.IndirizzoAggiornamenti & "stonecrm_es/version.txt"
                     asktoUpdate = "E' disponibile una nuova versione del software. Vuoi aggiornare ora?"
                     upTitle = "Aggiornamento"
-                    locationURL = "https://updates.example/stonecrm_es/VelvodorStoneCRMApp_Setup_es_v"
+                    locationURL = My.Settings.IndirizzoAggiornamenti & "stonecrm_es/VelvodorStoneCRMApp_Setup_es_v"
                     satisfy = "Conéctate a Internet para buscar nuevas actualizaciones"
                 Case Else
-                    urlVersion = "https://updates.example/stonecrm/version.txt"
+                    urlVersion = My.Settings.IndirizzoAggiornamenti & "stonecrm/version.txt"
                     asktoUpdate = "E' disponibile una nuova versione del software. Vuoi aggiornare ora?"
                     upTitle = "Aggiornamento software"
-                    locationURL = "https://updates.example/stonecrm/VelvodorStoneCRMApp_Setup_v"
+                    locationURL = My.Settings.IndirizzoAggiornamenti & "stonecrm/VelvodorStoneCRMApp_Setup_v"
                     satisfy = "Connettersi a internet per verificare la disponibilità di nuovi aggiornamenti."
             End Select
+            localVersion = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\bin\system\version.txt")
+            VersLBL.Text = localVersion
             Dim client As New WebClient
 
             remoteVersion = client.DownloadString(urlVersion)
-            localVersion = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\bin\system\version.txt")
-            VersLBL.Text = localVersion
             Console.WriteLine("UpdatedVersion: " & remoteVersion)
             Console.WriteLine("LocalVersion: " & localVersion)
 

@@ -9,6 +9,7 @@ Public Class infoSperimentale
         Try
             oWord = CreateObject("Word.Application")
             oDoc = oWord.Documents.Open(My.Application.Info.DirectoryPath & "\bin\models\SperimentaleMinoza.doc")
+            oWord.Visible = True
         Catch ex As Exception
 
         End Try
