@@ -7,7 +7,8 @@ Public Class MainForm
 
     ''' <summary>An empty project: no input, verdict or result.</summary>
     Sub NuovoProgetto()
-        For Each campo As Control In Campi().Concat({TaglioLBL, PFLBL, LBL_Sper})
+        ' tf stays with the product that TipologiaRinforzo shows.
+        For Each campo As Control In Campi().Except({TipologiaRinforzo.tfTB}).Concat({TaglioLBL, PFLBL, LBL_Sper})
             campo.Text = ""
         Next
         DatiPannello.nfCB.SelectedIndex = 0

@@ -2,11 +2,12 @@
 Public Class AvvioTests
     <Test>
     Public Sub LoSplashMostraLaVersioneEParApreMainForm()
-        Dim splash = Global.GaldaRel.My.MyProject.Forms.SplashForm
+        Global.GaldaRel.My.MySettings.Default.IndirizzoAggiornamenti = "http://127.0.0.1:9/"
+        Dim splash = Forms.SplashForm
         Esegui(Sub() splash.Show())
-        Console.WriteLine(String.Join("|", Messaggi))
         Assert.AreEqual(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "bin", "system", "version.txt")), splash.VersLBL.Text)
         splash.ParBT.PerformClick()
-        Assert.IsTrue(Global.GaldaRel.My.MyProject.Forms.MainForm.Visible)
+        Assert.IsTrue(Forms.MainForm.Visible)
+        Assert.IsFalse(splash.Visible)
     End Sub
 End Class
