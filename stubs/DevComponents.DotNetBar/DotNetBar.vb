@@ -131,8 +131,46 @@ End Namespace
 
 Namespace DevComponents.DotNetBar.Controls
 
+    ''' <summary>
+    ''' A GroupBox whose Text is its title. Its children stand in an inner panel below the title, so
+    ''' that their Locations count from the top of the content, as the designers place them.
+    ''' </summary>
     Public Class GroupPanel
         Inherits GroupBox
+        Private ReadOnly contenuto As Panel
+
+        Public Sub New()
+            contenuto = New Panel With {.Bounds = DisplayRectangle}
+            Controls.Add(contenuto)
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            If contenuto IsNot Nothing Then contenuto.Bounds = DisplayRectangle
+        End Sub
+
+        Protected Overrides Function CreateControlsInstance() As Control.ControlCollection
+            Return New Contenuti(Me)
+        End Function
+
+        Private Class Contenuti
+            Inherits Control.ControlCollection
+            Private ReadOnly gruppo As GroupPanel
+
+            Public Sub New(gruppo As GroupPanel)
+                MyBase.New(gruppo)
+                Me.gruppo = gruppo
+            End Sub
+
+            Public Overrides Sub Add(value As Control)
+                If gruppo.contenuto Is Nothing OrElse value Is gruppo.contenuto Then
+                    MyBase.Add(value)
+                Else
+                    gruppo.contenuto.Controls.Add(value)
+                End If
+            End Sub
+        End Class
+
         Public Property CanvasColor As Color
         Public Property ColorSchemeStyle As eDotNetBarStyle
         Public Property DrawTitleBox As Boolean
