@@ -18,25 +18,25 @@ Module Verifiche
 
     ''' <summary>Reads the inputs; when some are not set it says which and gives False.</summary>
     Function LeggiDati() As Boolean
-        Dim mancanti As New List(Of String)
+        ' The names of the three inputs and the message around them, in the current language.
+        Dim nomi As String(), messaggio As String
         Select Case lang
             Case "en-EN"
-                If MainForm.ResCompTB.Text = "" Then mancanti.Add("the masonry type")
-                If MainForm.EfTB.Text = "" Then mancanti.Add("the reinforcement")
-                If Not DatiPannello.Impostati Then mancanti.Add("the panel data")
-                If mancanti.Count > 0 Then MsgBox("Set " & String.Join(", ", mancanti) & " first.")
+                nomi = {"the masonry type", "the reinforcement", "the panel data"}
+                messaggio = "Set {0} first."
             Case "es-ES"
-                If MainForm.ResCompTB.Text = "" Then mancanti.Add("el tipo de mampostería")
-                If MainForm.EfTB.Text = "" Then mancanti.Add("el refuerzo")
-                If Not DatiPannello.Impostati Then mancanti.Add("los datos del panel")
-                If mancanti.Count > 0 Then MsgBox("Primero seleccione " & String.Join(", ", mancanti) & ".")
+                nomi = {"el tipo de mampostería", "el refuerzo", "los datos del panel"}
+                messaggio = "Primero seleccione {0}."
             Case Else
-                If MainForm.ResCompTB.Text = "" Then mancanti.Add("la tipologia di muratura")
-                If MainForm.EfTB.Text = "" Then mancanti.Add("il rinforzo")
-                If Not DatiPannello.Impostati Then mancanti.Add("i dati del pannello")
-                If mancanti.Count > 0 Then MsgBox("Impostare prima " & String.Join(", ", mancanti) & ".")
+                nomi = {"la tipologia di muratura", "il rinforzo", "i dati del pannello"}
+                messaggio = "Impostare prima {0}."
         End Select
-        If mancanti.Count > 0 Then Return False
+        Dim impostati As Boolean() = {MainForm.ResCompTB.Text <> "", MainForm.EfTB.Text <> "", DatiPannello.Impostati}
+        Dim mancanti As IEnumerable(Of String) = nomi.Where(Function(nome, i) Not impostati(i))
+        If mancanti.Any() Then
+            MsgBox(String.Format(messaggio, String.Join(", ", mancanti)))
+            Return False
+        End If
 
         fmd = CDbl(MainForm.ResCompTB.Text) / (FC * gammaM)
         tau0d = CDbl(MainForm.ResTagTB.Text) / (FC * gammaM)
