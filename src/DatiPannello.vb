@@ -1,7 +1,7 @@
 Public Class DatiPannello
     ' True once OK has accepted the data; the values stay in the boxes for the next checks.
     Public Impostati As Boolean
-    ' The values shown when the dialog opened, given back by Annulla.
+    ' The values shown when the dialog opened, given back by Annulla and by closing the window.
     Private precedenti As String()
 
     Public Function Caselle() As TextBox()
@@ -9,7 +9,10 @@ Public Class DatiPannello
     End Function
 
     Private Sub DatiPannello_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
-        If Visible Then precedenti = Caselle().Select(Function(c) c.Text).Concat({nfCB.Text, CStr(RettRB.Checked)}).ToArray()
+        If Not Visible Then Return
+        ' Mono keeps the DialogResult of the last showing, which would let closing pass for OK.
+        DialogResult = DialogResult.None
+        precedenti = Caselle().Select(Function(c) c.Text).Concat({nfCB.Text, CStr(RettRB.Checked)}).ToArray()
     End Sub
 
     Private Sub RettRB_CheckedChanged(sender As Object, e As EventArgs) Handles RettRB.CheckedChanged
@@ -38,7 +41,8 @@ Public Class DatiPannello
         DialogResult = DialogResult.OK
     End Sub
 
-    Private Sub AnnullaBT_Click(sender As Object, e As EventArgs) Handles AnnullaBT.Click
+    Private Sub DatiPannello_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If DialogResult = DialogResult.OK Then Return
         Dim caselle As TextBox() = Me.Caselle()
         For i As Integer = 0 To caselle.Length - 1
             caselle(i).Text = precedenti(i)

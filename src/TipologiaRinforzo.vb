@@ -34,6 +34,16 @@ Public Class TipologiaRinforzo
         propRinf()
     End Sub
 
+    Private Sub TipologiaRinforzo_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
+        ' Mono keeps the DialogResult of the last showing, which would let closing pass for OK.
+        If Visible Then DialogResult = DialogResult.None
+    End Sub
+
+    ' Annulla and the window's X give back the product that MainForm shows, and so its tf.
+    Private Sub TipologiaRinforzo_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If DialogResult <> DialogResult.OK Then ScegliProdotto(MainForm.ProdTB.Text)
+    End Sub
+
     Private Sub OkBT_Click(sender As Object, e As EventArgs) Handles OkBT.Click
         With MainForm
             .ProdTB.Text = ProdCB.Text

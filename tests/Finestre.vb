@@ -75,8 +75,6 @@ Module Finestre
                    Next
                    ' Clicked once the tick is over, so that the tick after it can answer a message box;
                    ' a dialog that refused its data is then closed with Annulla.
-                   ' Mono keeps the DialogResult of the last showing.
-                   dati.DialogResult = DialogResult.None
                    dati.BeginInvoke(Sub()
                                         dati.OkBT.PerformClick()
                                         If dati.DialogResult <> DialogResult.OK Then dati.AnnullaBT.PerformClick()

@@ -101,6 +101,33 @@ Public Class VerificheTests
     End Sub
 
     <Test>
+    Public Sub ChiusuraEAnnullaDelRinforzoLascianoTfDelProdottoInMainForm()
+        ImpostaPannello(Pannello("300", "600"))
+        For Each chiudi As Action(Of TipologiaRinforzo) In {Sub(f As TipologiaRinforzo) f.Close(), Sub(f As TipologiaRinforzo) f.AnnullaBT.PerformClick()}
+            Esegui(Sub() m.CaratteristicheRinforzoToolStripMenuItem.PerformClick(),
+                   Sub(f)
+                       DirectCast(f, TipologiaRinforzo).ProdCB.SelectedIndex = Rete66x66W
+                       chiudi(DirectCast(f, TipologiaRinforzo))
+                   End Sub)
+            m.Ver_BTN.PerformClick()
+            Assert.AreEqual(343.9, Math.Round(Vtf_Global, 1))
+        Next
+    End Sub
+
+    <Test>
+    Public Sub ChiudereDatiPannelloRidaIValoriPrecedenti()
+        ImpostaPannello(Pannello("300", "600"))
+        Esegui(Sub() m.TaglioBT.PerformClick(),
+               Sub(f)
+                   DirectCast(f, DatiPannello).lTB.Text = "abc"
+                   f.Close()
+               End Sub)
+        Esegui(Sub() m.Ver_BTN.PerformClick())
+        Assert.IsEmpty(Messaggi)
+        Assert.AreEqual(343.9, Math.Round(Vtf_Global, 1))
+    End Sub
+
+    <Test>
     Public Sub DatiPannelloAccettaSoloNumeri()
         Dim valori = Pannello("300", "600")
         valori(1) = "quaranta"
