@@ -27,11 +27,11 @@ Public Class AggiornamentiTests
     Public Sub FermaServer()
         server.Kill()
         Directory.Delete(cartella, True)
-        Global.GaldaRel.My.MySettings.Default.IndirizzoAggiornamenti = "http://127.0.0.1:9/"
+        Global.GaldaRel.My.MySettings.Default("IndirizzoAggiornamenti") = "http://127.0.0.1:9/"
     End Sub
 
     Private Sub ServeVersione(versione As String)
-        Global.GaldaRel.My.MySettings.Default.IndirizzoAggiornamenti = $"http://127.0.0.1:{Porta}/"
+        Global.GaldaRel.My.MySettings.Default("IndirizzoAggiornamenti") = $"http://127.0.0.1:{Porta}/"
         File.WriteAllText(Path.Combine(cartella, "stonecrm", "version.txt"), versione)
     End Sub
 
@@ -43,6 +43,24 @@ Public Class AggiornamentiTests
     End Sub
 
     <Test>
+    Public Sub IlProgrammaPrendeLIndirizzoDalSuoFileDiConfigurazione()
+        ' README's step: GaldaRel.exe.config points the setting at the server; the program started on its own asks it.
+        ServeVersione(nuova)
+        Dim config = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GaldaRel.exe.config")
+        Dim originale = File.ReadAllText(config)
+        File.WriteAllText(config, originale.Replace("https://updates.example/", $"http://127.0.0.1:{Porta}/"))
+        Dim programma = Process.Start(New ProcessStartInfo("mono", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GaldaRel.exe")) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Try
+            Dim riga = programma.StandardOutput.ReadLineAsync()
+            Assert.IsTrue(riga.Wait(TimeSpan.FromSeconds(30)), "the program asked no server")
+            Assert.AreEqual("UpdatedVersion: " & nuova, riga.Result)
+        Finally
+            programma.Kill()
+            File.WriteAllText(config, originale)
+        End Try
+    End Sub
+
+    <Test>
     Public Sub LaStessaVersioneNonVieneOfferta()
         ServeVersione(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "bin", "system", "version.txt")))
         Esegui(Sub() Forms.SplashForm.Show(), risposta:=DialogResult.No)
@@ -51,7 +69,7 @@ Public Class AggiornamentiTests
 
     <Test>
     Public Sub SenzaServerChiedeDiConnettersi()
-        Global.GaldaRel.My.MySettings.Default.IndirizzoAggiornamenti = "http://127.0.0.1:9/"
+        Global.GaldaRel.My.MySettings.Default("IndirizzoAggiornamenti") = "http://127.0.0.1:9/"
         Esegui(Sub() Forms.SplashForm.ControllaAggiornamenti())
         Assert.AreEqual({"Connettersi a internet per verificare la disponibilità di nuovi aggiornamenti."}, Messaggi)
     End Sub

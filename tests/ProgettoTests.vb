@@ -51,7 +51,7 @@ Public Class ProgettoTests
 
     <Test>
     Public Sub EsciChiudeIlProgramma()
-        Global.GaldaRel.My.MySettings.Default.IndirizzoAggiornamenti = "http://127.0.0.1:9/"
+        Global.GaldaRel.My.MySettings.Default("IndirizzoAggiornamenti") = "http://127.0.0.1:9/"
         Dim splash = Forms.SplashForm
         Esegui(Sub() splash.Show())
         splash.ParBT.PerformClick()

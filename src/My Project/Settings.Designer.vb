@@ -7,15 +7,12 @@ Namespace My
 
         Public Shared ReadOnly Property [Default] As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/")>
-        Public Property IndirizzoAggiornamenti() As String
+        Public ReadOnly Property IndirizzoAggiornamenti() As String
             Get
                 Return CType(Me("IndirizzoAggiornamenti"), String)
             End Get
-            Set(value As String)
-                Me("IndirizzoAggiornamenti") = value
-            End Set
         End Property
     End Class
 
