@@ -50,8 +50,8 @@ Public Class SplashForm
 
                 Case "es-ES"
                     urlVersion = My.Settings.IndirizzoAggiornamenti & "stonecrm_es/version.txt"
-                    asktoUpdate = "E' disponibile una nuova versione del software. Vuoi aggiornare ora?"
-                    upTitle = "Aggiornamento"
+                    asktoUpdate = "Hay una nueva versión del software disponible. ¿Quieres actualizar ahora?"
+                    upTitle = "Actualización"
                     locationURL = My.Settings.IndirizzoAggiornamenti & "stonecrm_es/VelvodorStoneCRMApp_Setup_es_v"
                     satisfy = "Conéctate a Internet para buscar nuevas actualizaciones"
                 Case Else
@@ -63,9 +63,10 @@ Public Class SplashForm
             End Select
             localVersion = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\bin\system\version.txt")
             VersLBL.Text = localVersion
-            Dim client As New WebClient
+            Using client As New WebClient
 
-            remoteVersion = client.DownloadString(urlVersion)
+                remoteVersion = client.DownloadString(urlVersion)
+            End Using
             Console.WriteLine("UpdatedVersion: " & remoteVersion)
             Console.WriteLine("LocalVersion: " & localVersion)
 

@@ -11,7 +11,7 @@ Public Class infoSperimentale
             oDoc = oWord.Documents.Open(My.Application.Info.DirectoryPath & "\bin\models\SperimentaleMinoza.doc")
             oWord.Visible = True
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
