@@ -2,66 +2,66 @@ Module prpRinforzo
     Public Sub propRinf()
 
         Dim prodSel As Object
-        Dim xi As String
-        Dim xf, xe, xt, xv, xu As Double
+        Dim maglia As String
+        Dim an, fT, ef, epsu, tf As Double
         prodSel = TipologiaRinforzo.ProdCB.SelectedItem
         If prodSel = "VELVODOR MESH GLASS 40x40" Then
-            xi = "40x40"
+            maglia = "40x40"
 
 
-            xf = CDbl(7.25)
-            xe = CDbl(1000)
-            xt = CDbl(30000)
-            xv = CDbl(0.018)
-            xu = CDbl(0.597)
+            an = 7.25
+            fT = 1000
+            ef = 30000
+            epsu = 0.018
+            tf = 0.597
 
 
         ElseIf prodSel = "VELVODOR MESH GLASS 80x80" Then
-            xi = "80x80"
-            xf = CDbl(8.3)
-            xe = CDbl(1000)
-            xt = CDbl(30000)
-            xv = CDbl(0.018)
-            xu = CDbl(0.67)
+            maglia = "80x80"
+            an = 8.3
+            fT = 1000
+            ef = 30000
+            epsu = 0.018
+            tf = 0.67
         ElseIf prodSel = "VELVODOR MESH GLASS 33x33" Then
-            xi = "33x33"
-            xf = CDbl(3.6)
-            xe = CDbl(1055.7)
-            xt = CDbl(27000)
-            xv = CDbl(0.021)
-            xu = CDbl(0.035)
+            maglia = "33x33"
+            an = 3.6
+            fT = 1055.7
+            ef = 27000
+            epsu = 0.021
+            tf = 0.035
 
         ElseIf prodSel = "VELVODOR MESH GLASS 66x66L" Then
-            xi = "66x66"
-            xf = CDbl(3.6)
-            xe = CDbl(527.85)
-            xt = CDbl(27000)
-            xv = CDbl(0.021)
-            xu = CDbl(0.035)
+            maglia = "66x66"
+            an = 3.6
+            fT = 527.85
+            ef = 27000
+            epsu = 0.021
+            tf = 0.035
         ElseIf prodSel = "VELVODOR MESH GLASS 66x66W" Then
-            xi = "66x66"
-            xf = CDbl(5.4)
-            xe = CDbl(1312.5)
-            xt = CDbl(27000)
-            xv = CDbl(0.021)
-            xu = CDbl(0.035)
+            maglia = "66x66"
+            an = 5.4
+            fT = 1312.5
+            ef = 27000
+            epsu = 0.021
+            tf = 0.035
         ElseIf prodSel = "VELVODOR MESH GLASS 99x99" Then
-            xi = "99x99"
-            xf = CDbl(3.6)
-            xe = CDbl(351.9)
-            xt = CDbl(27000)
-            xv = CDbl(0.021)
-            xu = CDbl(0.035)
+            maglia = "99x99"
+            an = 3.6
+            fT = 351.9
+            ef = 27000
+            epsu = 0.021
+            tf = 0.035
         End If
 
 
         With TipologiaRinforzo
-            .DMagliaTB.Text = xi
-            .AnTB.Text = xf.ToString
-            .fTTB.Text = xe.ToString
-            .EfTB.Text = xt.ToString
-            .epsuTB.Text = xv.ToString
-            .tfTB.Text = xu.ToString
+            .DMagliaTB.Text = maglia
+            .AnTB.Text = an.ToString
+            .fTTB.Text = fT.ToString
+            .EfTB.Text = ef.ToString
+            .epsuTB.Text = epsu.ToString
+            .tfTB.Text = tf.ToString
 
         End With
     End Sub
