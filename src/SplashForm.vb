@@ -1,7 +1,7 @@
 Imports System.Net
 Imports System.IO.Directory
 Public Class SplashForm
-    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ParBT.Click
+    Private Sub ParBT_Click(sender As Object, e As EventArgs) Handles ParBT.Click
         MainForm.Show()
         Me.Hide()
     End Sub
@@ -28,14 +28,14 @@ Public Class SplashForm
     ''' <summary>Shows the local version and offers the update when the server has a newer one.</summary>
     Public Sub ControllaAggiornamenti()
         Dim remoteVersion, localVersion As String
-        Dim satisfy As String
+        Dim connectMessage As String
         Select Case lang
             Case "en-EN"
-                satisfy = "Connect to the Internet to check for new updates."
+                connectMessage = "Connect to the Internet to check for new updates."
             Case "es-ES"
-                satisfy = "Conéctate a Internet para buscar nuevas actualizaciones"
+                connectMessage = "Conéctate a Internet para buscar nuevas actualizaciones"
             Case Else
-                satisfy = "Connettersi a internet per verificare la disponibilità di nuovi aggiornamenti."
+                connectMessage = "Connettersi a internet per verificare la disponibilità di nuovi aggiornamenti."
         End Select
         Try
 
@@ -46,20 +46,20 @@ Public Class SplashForm
                     asktoUpdate = "A new version of the software is available. Do you want to upgrade now?"
                     upTitle = "Software update"
                     locationURL = My.Settings.IndirizzoAggiornamenti & "stonecrm_en/VelvodorStoneCRMApp_Setup_en_v"
-                    satisfy = "Connect to the Internet to check for new updates."
+                    connectMessage = "Connect to the Internet to check for new updates."
 
                 Case "es-ES"
                     urlVersion = My.Settings.IndirizzoAggiornamenti & "stonecrm_es/version.txt"
                     asktoUpdate = "Hay una nueva versión del software disponible. ¿Quieres actualizar ahora?"
                     upTitle = "Actualización"
                     locationURL = My.Settings.IndirizzoAggiornamenti & "stonecrm_es/VelvodorStoneCRMApp_Setup_es_v"
-                    satisfy = "Conéctate a Internet para buscar nuevas actualizaciones"
+                    connectMessage = "Conéctate a Internet para buscar nuevas actualizaciones"
                 Case Else
                     urlVersion = My.Settings.IndirizzoAggiornamenti & "stonecrm/version.txt"
                     asktoUpdate = "E' disponibile una nuova versione del software. Vuoi aggiornare ora?"
                     upTitle = "Aggiornamento software"
                     locationURL = My.Settings.IndirizzoAggiornamenti & "stonecrm/VelvodorStoneCRMApp_Setup_v"
-                    satisfy = "Connettersi a internet per verificare la disponibilità di nuovi aggiornamenti."
+                    connectMessage = "Connettersi a internet per verificare la disponibilità di nuovi aggiornamenti."
             End Select
             localVersion = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\bin\system\version.txt")
             VersLBL.Text = localVersion
@@ -79,7 +79,7 @@ Public Class SplashForm
 
         Catch ex As Exception
 
-            MsgBox(satisfy)
+            MsgBox(connectMessage)
 
             'go ahead and open the program
 
