@@ -2,19 +2,19 @@ Public Class DettagliPressoFlessione
 
     Private Sub DettagliPressoFlessione_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim VerificaSoddisfata As String
-        Dim VerificaNonSoddisfata As String
+        Dim VerificaSoddisfatta As String
+        Dim VerificaNonSoddisfatta As String
 
         ' Any other lang value leaves both verdict strings Nothing, so the labels show no text.
         If lang = "it-IT" Then
-            VerificaSoddisfata = "VERIFICA SODDISFATTA"
-            VerificaNonSoddisfata = "VERIFICA NON SODDISFATTA"
+            VerificaSoddisfatta = "VERIFICA SODDISFATTA"
+            VerificaNonSoddisfatta = "VERIFICA NON SODDISFATTA"
         ElseIf lang = "en-EN" Then
-            VerificaSoddisfata = "VERIFICATION SATISFIED"
-            VerificaNonSoddisfata = "VERIFICATION NOT SATISFIED"
+            VerificaSoddisfatta = "VERIFICATION SATISFIED"
+            VerificaNonSoddisfatta = "VERIFICATION NOT SATISFIED"
         ElseIf lang = "es-ES" Then
-            VerificaSoddisfata = "VERIFICACIÓN CONFORME"
-            VerificaNonSoddisfata = "VERIFICACIÓN NO CONFORME"
+            VerificaSoddisfatta = "VERIFICACIÓN CONFORME"
+            VerificaNonSoddisfatta = "VERIFICACIÓN NO CONFORME"
         End If
 
         yn0TB.Text = yn0_Global.ToString("N1")
@@ -29,22 +29,22 @@ Public Class DettagliPressoFlessione
         ' Equality passes: the check holds when the resisting moment at least equals the design
         ' moment.
         If Mrd0_Global >= Med_Global Then
-            MurNRLBL.Text = VerificaSoddisfata
+            MurNRLBL.Text = VerificaSoddisfatta
             MurNRLBL.ForeColor = Color.Green
             MurNRLBL.Location = New Point(47, 145)
         Else
-            MurNRLBL.Text = VerificaNonSoddisfata
+            MurNRLBL.Text = VerificaNonSoddisfatta
             MurNRLBL.ForeColor = Color.Red
             ' The longer failure text starts further left (29 instead of 47).
             MurNRLBL.Location = New Point(29, 145)
         End If
 
         If Mrd_Global >= Med_Global Then
-            MurRLBL.Text = VerificaSoddisfata
+            MurRLBL.Text = VerificaSoddisfatta
             MurRLBL.ForeColor = Color.Green
             MurRLBL.Location = New Point(47, 145)
         Else
-            MurRLBL.Text = VerificaNonSoddisfata
+            MurRLBL.Text = VerificaNonSoddisfatta
             MurRLBL.ForeColor = Color.Red
             MurRLBL.Location = New Point(29, 145)
         End If
