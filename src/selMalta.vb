@@ -2,15 +2,6 @@ Module selMalta
     Sub chooseMalta(malta As ComboBox)
         Try
             Dim newList() As String = {"VELVODOR WALL STRUKTURA"}
-            Dim jointName As String
-            Select Case lang
-                Case "en-EN"
-                    jointName = "Glass"
-                Case "es-ES"
-                    jointName = "Vidrio"
-                Case Else
-                    jointName = "Vetro"
-            End Select
             malta.Items.Clear()
             For Each element As String In newList
                 malta.Items.Add(element)
