@@ -1,6 +1,6 @@
-' Expected values worked out by hand from DESIGN.md section 4 for the panel l 4 m, t 0.4 m, h 3 m,
-' N 400 kN, one reinforced face, brick masonry (fm 2.6, tau0 0.05, w 18) and the 40x40 mesh
-' (Ef 30000, epsu 0.018, tf 0.597): fmd 0.963, tau0d 0.01852, epsfd 0.012.
+' Expected values worked out by hand from the formulas of src/Verifiche.vb for the panel l 4 m,
+' t 0.4 m, h 3 m, N 400 kN, one reinforced face, brick masonry (fm 2.6, tau0 0.05, w 18) and the
+' 40x40 mesh (Ef 30000, epsu 0.018, tf 0.597): fmd 0.963, tau0d 0.01852, epsfd 0.012.
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class VerificheTests
     Private m As MainForm
